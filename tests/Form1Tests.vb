@@ -1,6 +1,5 @@
 Imports System.Reflection
 Imports System.Windows.Forms
-Imports Saat2
 Imports Xunit
 
 Public Class Form1Tests
